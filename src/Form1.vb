@@ -96,7 +96,7 @@ Public Class Form1
         End If
 
         If File.Exists("C:\Keil\UV4\Uv4.exe") Then
-            TextBox2.Text = TextBox2.Text & ", V4"
+            TextBox2.Text = If(TextBox2.Text = "", "V4", TextBox2.Text & ", V4")
         End If
 
         ' An empty text here means neither IDE executable was found.

@@ -62,6 +62,12 @@ Public Class LauncherTests
         Assert.Equal("V3, V4", both.TextBox2.Text)
         Assert.Equal("V9.9", both.TextBox3.Text)
         both.Close()
+
+        File.Delete("C:\Keil\UV3\Uv3.exe")
+        Dim v4 As New Form1()
+        v4.Show()
+        Assert.Equal("V4", v4.TextBox2.Text)
+        v4.Close()
     End Sub
 
     <Fact>
