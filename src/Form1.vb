@@ -28,9 +28,9 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The first line of PULL_IN.txt holds the path of the chip-programming tool.
-        Dim FileStream As New System.IO.StreamReader("C:\Funny8051\PULL_IN.txt")
-        Dim str As String = FileStream.ReadLine
-        FileStream.Close()
+        Dim reader As New System.IO.StreamReader("C:\Funny8051\PULL_IN.txt")
+        Dim str As String = reader.ReadLine
+        reader.Close()
 
         If File.Exists(str) Then
             Process.Start(str)
@@ -67,12 +67,12 @@ Public Class Form1
 
 
     Private Sub LinkLabel3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        Dim FileStream As New System.IO.StreamReader("C:\Funny8051\PULL_IN.txt")
+        Dim reader As New System.IO.StreamReader("C:\Funny8051\PULL_IN.txt")
         Dim str As String
         ' Skip the first line; the second line of PULL_IN.txt holds the project folder.
-        FileStream.ReadLine()
-        str = FileStream.ReadLine
-        FileStream.Close()
+        reader.ReadLine()
+        str = reader.ReadLine
+        reader.Close()
         If Directory.Exists(str) Then
             Process.Start(str)
         Else
@@ -88,7 +88,7 @@ Public Class Form1
 
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim FileStream As StreamReader
+        Dim reader As StreamReader
 
 
         If File.Exists("C:\Keil\UV3\Uv3.exe") Then
@@ -109,9 +109,9 @@ Public Class Form1
         ' The FCOM version shown is the first line of its changelog, read only when UART.exe also
         ' exists.
         If (File.Exists("C:\FCOM\changlog.txt") And File.Exists("C:\FCOM\UART.exe")) Then
-            FileStream = New System.IO.StreamReader("C:\FCOM\changlog.txt")
-            TextBox3.Text = FileStream.ReadLine
-            FileStream.Close()
+            reader = New System.IO.StreamReader("C:\FCOM\changlog.txt")
+            TextBox3.Text = reader.ReadLine
+            reader.Close()
         Else
             TextBox3.Text = "不存在"
 

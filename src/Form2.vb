@@ -4,17 +4,17 @@ Public Class Form2
 
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' 設定檔第一行是燒錄程式，第二行是專案放置處
-        Dim FileStream As New System.IO.StreamReader("C:\Funny8051\PULL_IN.txt")
-        TextBox1.Text = FileStream.ReadLine
-        TextBox2.Text = FileStream.ReadLine
-        FileStream.Close()
+        Dim reader As New System.IO.StreamReader("C:\Funny8051\PULL_IN.txt")
+        TextBox1.Text = reader.ReadLine
+        TextBox2.Text = reader.ReadLine
+        reader.Close()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim FileStream As New System.IO.StreamWriter("C:\Funny8051\PULL_IN.txt")
-        FileStream.WriteLine(TextBox1.Text)
-        FileStream.WriteLine(TextBox2.Text)
-        FileStream.Close()
+        Dim writer As New System.IO.StreamWriter("C:\Funny8051\PULL_IN.txt")
+        writer.WriteLine(TextBox1.Text)
+        writer.WriteLine(TextBox2.Text)
+        writer.Close()
         Me.Close()
     End Sub
 
